@@ -349,6 +349,83 @@ Partial Public Class RainwaterHarvester
     End Sub
 
     ''' <summary>
+    ''' Each range button ticks the six hour boxes of its range and leaves the other boxes as they
+    ''' are. "Clear All Times" unticks all 24.
+    ''' </summary>
+    Private Sub EarlyMorningBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EarlyMorningBut.Click
+
+        CB_Midnight.Checked = True
+        CB_1AM.Checked = True
+        CB_2AM.Checked = True
+        CB_3AM.Checked = True
+        CB_4AM.Checked = True
+        CB_5AM.Checked = True
+
+    End Sub
+
+    Private Sub LateMorningBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LateMorningBut.Click
+
+        CB_6AM.Checked = True
+        CB_7AM.Checked = True
+        CB_8AM.Checked = True
+        CB_9AM.Checked = True
+        CB_10AM.Checked = True
+        CB_11AM.Checked = True
+
+    End Sub
+
+    Private Sub EarlyAfternoonBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EarlyAfternoonBut.Click
+
+        CB_Noon.Checked = True
+        CB_1PM.Checked = True
+        CB_2PM.Checked = True
+        CB_3PM.Checked = True
+        CB_4PM.Checked = True
+        CB_5PM.Checked = True
+
+    End Sub
+
+    Private Sub LateAfternoonBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LateAfternoonBut.Click
+
+        CB_6PM.Checked = True
+        CB_7PM.Checked = True
+        CB_8PM.Checked = True
+        CB_9PM.Checked = True
+        CB_10PM.Checked = True
+        CB_11PM.Checked = True
+
+    End Sub
+
+    Private Sub ClearTimesBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearTimesBut.Click
+
+        CB_Midnight.Checked = False
+        CB_1AM.Checked = False
+        CB_2AM.Checked = False
+        CB_3AM.Checked = False
+        CB_4AM.Checked = False
+        CB_5AM.Checked = False
+        CB_6AM.Checked = False
+        CB_7AM.Checked = False
+        CB_8AM.Checked = False
+        CB_9AM.Checked = False
+        CB_10AM.Checked = False
+        CB_11AM.Checked = False
+        CB_Noon.Checked = False
+        CB_1PM.Checked = False
+        CB_2PM.Checked = False
+        CB_3PM.Checked = False
+        CB_4PM.Checked = False
+        CB_5PM.Checked = False
+        CB_6PM.Checked = False
+        CB_7PM.Checked = False
+        CB_8PM.Checked = False
+        CB_9PM.Checked = False
+        CB_10PM.Checked = False
+        CB_11PM.Checked = False
+
+    End Sub
+
+    ''' <summary>
     ''' A new Graph is created on every click and shown modally, so this form cannot be edited until
     ''' the graph window closes.
     ''' </summary>
