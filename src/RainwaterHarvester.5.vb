@@ -579,7 +579,7 @@ Partial Public Class RainwaterHarvester
                             Current_Cistern_Vol = OutputDataArray(x - 1, 2)
 
                             'Check to see if the Current Cistern Volume is below the Backup Trigger (Backup Water Option on)
-                            If CB_WaterBackup.Checked = True And OutputDataArray(x - 1, 3) < ((Backup_Trigger + 1.0F) / 100) Then
+                            If CB_WaterBackup.Checked = True And OutputDataArray(x - 1, 3) < (Backup_Trigger / 100) Then
                                 Backup_Water_Used = Backup_Water_Used + (Cistern_Vol_Max * (Backup_Stop / 100) - Current_Cistern_Vol)
                                 Current_Cistern_Vol = Cistern_Vol_Max * (Backup_Stop / 100)
                             End If
@@ -878,12 +878,10 @@ Partial Public Class RainwaterHarvester
                             ' drawn.
                             If Irrigation_Month = False Then Irrigation_Volume = 0
 
-                            ' And binds tighter than Or, so this reads Sunday Or (Saturday And not
-                            ' ChkWeekend). Sunday always gets no toilet volume, and Saturday gets
-                            ' none only while ChkWeekend is unchecked. Other days get
-                            ' Toilet_People × 5 flushes × Toilet_Flush_Vol, e.g. 3 × 5 × 1.6 = 24
-                            ' gal.
-                            If Day_Of_Week = 1 Or Day_Of_Week = 7 And ChkWeekend.Checked = False Then
+                            ' Saturday and Sunday get no toilet volume while ChkWeekend is
+                            ' unchecked. Other days get Toilet_People × 5 flushes ×
+                            ' Toilet_Flush_Vol, e.g. 3 × 5 × 1.6 = 24 gal.
+                            If (Day_Of_Week = 1 Or Day_Of_Week = 7) And ChkWeekend.Checked = False Then
                                 DayToiletVolume = 0
                             Else
                                 DayToiletVolume = Toilet_People * 5 * Toilet_Flush_Vol
@@ -1033,7 +1031,7 @@ Partial Public Class RainwaterHarvester
                             End If
 
                             'Check to see if the Current Cistern Volume is below the Backup Trigger (Backup Water Option on)
-                            If CB_WaterBackup.Checked = True And OutputDataArray(x - 1, 3) < ((Backup_Trigger + 1.0F) / 100) Then
+                            If CB_WaterBackup.Checked = True And OutputDataArray(x - 1, 3) < (Backup_Trigger / 100) Then
                                 Backup_Water_Used = Backup_Water_Used + (Cistern_Vol_Max * (Backup_Stop / 100) - Current_Cistern_Vol)
                                 Current_Cistern_Vol = Cistern_Vol_Max * (Backup_Stop / 100)
                             End If
@@ -1336,11 +1334,10 @@ Partial Public Class RainwaterHarvester
 
                             End If
 
-                            ' The precedence is the same as in the daily loop: Sunday hours always
-                            ' get no toilet volume, and Saturday hours get none only while
+                            ' As in the daily loop, weekend hours get no toilet volume while
                             ' ChkWeekend is unchecked. Toilet_People was divided by 24 at 888, so
                             ' 3 people × 5 × 1.6 gal gives 1 gal per hour and 24 gal per day.
-                            If Day_Of_Week = 1 Or Day_Of_Week = 7 And ChkWeekend.Checked = False Then
+                            If (Day_Of_Week = 1 Or Day_Of_Week = 7) And ChkWeekend.Checked = False Then
                                 DayToiletVolume = 0
                             Else
                                 DayToiletVolume = Toilet_People * 5 * Toilet_Flush_Vol
@@ -1451,7 +1448,7 @@ Partial Public Class RainwaterHarvester
                                     If Current_Cistern_Vol + ((Capture_Ratio * (First_Flush_Depth - (Daily_First_Flush - InputDataArray(x, 5))) / 12) * Roof_Area * 7.4805) > Cistern_Vol_Max Then
                                         Tot_Event_Flush_First = Tot_Event_Flush_First + (Cistern_Vol_Max - Current_Cistern_Vol)
                                     Else
-                                        Tot_Event_Flush_First = Tot_Event_Flush_First + (((Capture_Ratio * ((Daily_First_Flush - InputDataArray(x, 5))) / 12) * Roof_Area * 7.4805))
+                                        Tot_Event_Flush_First = Tot_Event_Flush_First + (((Capture_Ratio * (First_Flush_Depth - (Daily_First_Flush - InputDataArray(x, 5))) / 12) * Roof_Area * 7.4805))
                                     End If
                                 End If
                                 Transpiration_Used = True
