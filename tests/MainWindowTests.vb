@@ -15,8 +15,24 @@ Public Class MainWindowTests
                 form.TB_Failure.Text, form.TB_FirstFlushVol.Text, form.TB_NitrogenOut.Text, form.TB_PaybackPeriod.Text}
     End Function
 
+    ''' <summary>
+    ''' Hourly rain lines for 7 January 2009 and the first two hours of the 8th, with the given
+    ''' inches at the given hours of the 7th.
+    ''' </summary>
+    Private Shared Function HourlyRain(ByVal inches As String, ByVal ParamArray hours() As Integer) As String()
+        Return Enumerable.Range(0, 26).Select(Function(i) $"{1 + i \ 24},2009,1,{7 + i \ 24},{i Mod 24},{If(hours.Contains(i), inches, "0")}").ToArray()
+    End Function
+
     ' 1 in on 1,000 sq ft at 0.9 gives 561.0375 gal; 200 gal a day is drawn from a 1,000 gal cistern.
     Private Shared ReadOnly WeekOfRain() As String = DailyRain("0", "1.0", "2.0", "0", "0", "0", "0.5", "0", "0", "0")
+
+    ''' <summary>Runs the week of rain, 200 gal drawn a day, and returns the rain file.</summary>
+    Private Shared Function SimulateWeek(ByVal s As Session) As String
+        Dim rain As String = s.WriteFile("week.rai", WeekOfRain)
+        s.Form.TB_DailyUsage.Text = "200"
+        s.Simulate(rain)
+        Return rain
+    End Function
 
     <Fact>
     Public Sub HourButtons_TickTheirRanges_AndClearUnticksAll()
@@ -66,8 +82,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub DailySimulation_FillsOutputs_AndSecondRunKeepsThePrevious()
         Using s As New Session()
-            s.Form.TB_DailyUsage.Text = "200"
-            s.Simulate(s.WriteFile("week.rai", WeekOfRain))
+            SimulateWeek(s)
 
             Assert.Empty(s.Messages)
             Assert.Equal("Daily Simulation Results", s.Form.SimulationModeLabel.Text)
@@ -90,9 +105,8 @@ Public Class MainWindowTests
     <Fact>
     Public Sub HourlySimulation_FillsOutputs()
         Using s As New Session()
-            Dim lines = Enumerable.Range(0, 26).Select(Function(i) $"{1 + i \ 24},2009,1,{7 + i \ 24},{i Mod 24},{If(i = 2 OrElse i = 3, "0.6", "0")}").ToArray()
             s.Form.TB_DailyUsage.Text = "240"
-            s.Simulate(s.WriteFile("day.rai", lines))
+            s.Simulate(s.WriteFile("day.rai", HourlyRain("0.6", 2, 3)))
 
             Assert.Empty(s.Messages)
             Assert.Equal("Hourly Simulation Results", s.Form.SimulationModeLabel.Text)
@@ -117,9 +131,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub SaveResults_WritesHeaderAndOneLineARow_DailyAndHourly()
         Using s As New Session()
-            s.Form.TB_DailyUsage.Text = "200"
-            Dim rain As String = s.WriteFile("week.rai", WeekOfRain)
-            s.Simulate(rain)
+            Dim rain As String = SimulateWeek(s)
             Dim daily As String = Path.Combine(s.Folder, "daily.csv")
             s.ChooseFile(daily)
             s.Click(s.Form.Outputs, s.Form.SaveBrowse_But)
@@ -131,9 +143,8 @@ Public Class MainWindowTests
                           "1/2/2009,1,361.0375,0", "1/3/2009,2,800,483.1125", "1/4/2009,0,600,0", "1/5/2009,0,400,0",
                           "1/6/2009,0,200,0", "1/7/2009,0.5,280.51875,0", "1/8/2009,0,80.51875,0", "1/9/2009,0,0,0"}, lines.Skip(24))
 
-            Dim hours = Enumerable.Range(0, 26).Select(Function(i) $"{1 + i \ 24},2009,1,{7 + i \ 24},{i Mod 24},{If(i = 2, "1", "0")}").ToArray()
             s.Form.TB_DailyUsage.Text = "0"
-            s.Simulate(s.WriteFile("day.rai", hours))
+            s.Simulate(s.WriteFile("day.rai", HourlyRain("1", 2)))
             Dim hourly As String = Path.Combine(s.Folder, "hourly.csv")
             s.ChooseFile(hourly)
             s.Click(s.Form.Outputs, s.Form.SaveBrowse_But)
@@ -192,8 +203,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub Animation_MovesForward_StopHolds_ResetReturnsToFirstRow()
         Using s As New Session()
-            s.Form.TB_DailyUsage.Text = "200"
-            s.Simulate(s.WriteFile("week.rai", WeekOfRain))
+            SimulateWeek(s)
 
             s.Click(s.Form.Outputs, s.Form.But_Animate)
             s.Wait(500)
@@ -212,8 +222,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub GraphWindow_TakesItsRangeFromTheRun_AndUpdateScaleRedraws()
         Using s As New Session()
-            s.Form.TB_DailyUsage.Text = "200"
-            s.Simulate(s.WriteFile("week.rai", WeekOfRain))
+            SimulateWeek(s)
             Dim labels As String = "", sliderMax As Integer, scaleMax As Double
             s.OnWindow(Sub(window)
                            Dim g = CType(window, Graph)
