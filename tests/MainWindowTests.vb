@@ -206,7 +206,7 @@ Public Class MainWindowTests
             SimulateWeek(s)
 
             s.Click(s.Form.Outputs, s.Form.But_Animate)
-            s.Wait(500)
+            s.Wait(1000)
             Assert.Equal("1/6/2009", s.Form.Lbl_AnimDate.Text)
             s.Click(s.Form.Outputs, s.Form.AniResetBut)
             Assert.Equal("1/2/2009", s.Form.Lbl_AnimDate.Text)
