@@ -226,10 +226,10 @@ Partial Public Class RainwaterHarvester
             xdocNew.Save(NewFileName)
 
         Catch Ex As Exception
-            ' Every exception from the dialog, the tree or the write ends here, whatever its
-            ' cause, and always shows this same text. Nothing is rethrown, so the handler returns
-            ' normally and the form stays open.
-            MessageBox.Show("Version 3.5 or higher of the Microsoft .NET framework must be installed to use this feature")
+            ' Every exception from the dialog, the tree or the write ends here and is shown with
+            ' its own message. Nothing is rethrown, so the handler returns normally and the form
+            ' stays open.
+            MessageBox.Show("The input file could not be saved: " + Ex.Message)
         End Try
     End Sub
 

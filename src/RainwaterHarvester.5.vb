@@ -98,8 +98,8 @@ Partial Public Class RainwaterHarvester
             TB_NitrogenOut_Prev.Visible = False
         End If
 
-        ' This check uses InputFileName as the previous run left it. The text box value is copied
-        ' in at 425 and checked again at 427.
+        ' InputFileName follows the text box through FileNameBox_TextChanged. The text box value
+        ' is copied in again and checked again before the file is read.
         If File.Exists(InputFileName) Then
         Else
             MessageBox.Show("Input File Does Not Exist")
@@ -133,8 +133,8 @@ Partial Public Class RainwaterHarvester
                 MessageBox.Show("Enter Toilet Flush Volume")
             Else
                 If Trim(TB_SewerCost.Text) = "" Then TB_SewerCost.Text = 0
-                If Trim(TB_BackupTrigger.Text) = "" And CB_WaterBackup.Checked Then MessageBox.Show("Enter % of Cistern Volume to Start Filling with Backup Water")
-                If Trim(TB_BackupStop.Text) = "" And CB_WaterBackup.Checked Then MessageBox.Show("Enter % of Cistern Volume to Stop Filling with Backup Water")
+                If Trim(TB_BackupTrigger.Text) = "" And CB_WaterBackup.Checked Then MessageBox.Show("Enter % of Cistern Volume to Start Filling with Backup Water") : Exit Sub
+                If Trim(TB_BackupStop.Text) = "" And CB_WaterBackup.Checked Then MessageBox.Show("Enter % of Cistern Volume to Stop Filling with Backup Water") : Exit Sub
 
                 'Monthly Alternate Water Supply
                 If Trim(TB_Jan.Text) = "" Then TB_Jan.Text = 0
@@ -468,6 +468,7 @@ Partial Public Class RainwaterHarvester
                     Inputs.Add(nextLine.Split(","c))
                     nextLine = sr.ReadLine()
                 Loop
+                sr.Close()
 
                 'Count the Columns
                 For Each inputRow In Inputs

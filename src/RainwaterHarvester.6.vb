@@ -51,6 +51,8 @@ Partial Public Class RainwaterHarvester
             ' = 100. For example, 0.25 gives a bar from y = 100 to y = 75.
             Dim p2 As New Point(40, 100 - 100 * OutputDataArray(ak, 3))
             g1.DrawLine(a1, p1, p2)
+            a1.Dispose()
+            g1.Dispose()
             ' The date is built from columns 2, 3 and 1 in that order, the same as the date column
             ' in the saved file.
             Lbl_AnimDate.Text = InputDataArray(ak, 2).ToString + "/" + InputDataArray(ak, 3).ToString + "/" + InputDataArray(ak, 1).ToString

@@ -18,43 +18,49 @@ Partial Public Class RainwaterHarvester
             ' With XmlResolver set to Nothing, Load fetches no external DTD or entity that the
             ' file refers to, so nothing outside the chosen file is read while it loads.
             petFile.XmlResolver = Nothing
-            ' If the file is not well-formed XML, Load throws here, before any PET box has been
-            ' changed.
-            petFile.Load(petFilePath)
+            Try
+                ' If the file is not well-formed XML, Load throws here, before any PET box has been
+                ' changed, and the last Catch says why.
+                petFile.Load(petFilePath)
 
-            ' The months are read and written one at a time in calendar order. If one element is
-            ' absent, SelectSingleNode returns Nothing for it and the read stops there, leaving
-            ' the earlier months already replaced and the later ones untouched. So the file must
-            ' hold all twelve elements.
-            Dim JanPET, FebPET, MarPET, AprPET, MayPET, JunPET, JulPET, AugPET, SepPET, OctPET, NovPET, DecPET As System.Xml.XmlNode
-            ' The "//" path matches an element of this name at any depth, and only the first match
-            ' in document order is used. Element names are case-sensitive, so "janpet" would not
-            ' match. InnerText is copied with no numeric check, so any spaces or extra text in the
-            ' file reach the box unchanged.
-            JanPET = petFile.SelectSingleNode("//JanPET")
-            TB_Jan_PET.Text = JanPET.InnerText
-            FebPET = petFile.SelectSingleNode("//FebPET")
-            TB_Feb_PET.Text = FebPET.InnerText
-            MarPET = petFile.SelectSingleNode("//MarPET")
-            TB_Mar_PET.Text = MarPET.InnerText
-            AprPET = petFile.SelectSingleNode("//AprPET")
-            TB_Apr_PET.Text = AprPET.InnerText
-            MayPET = petFile.SelectSingleNode("//MayPET")
-            TB_May_PET.Text = MayPET.InnerText
-            JunPET = petFile.SelectSingleNode("//JunPET")
-            TB_Jun_PET.Text = JunPET.InnerText
-            JulPET = petFile.SelectSingleNode("//JulPET")
-            TB_Jul_PET.Text = JulPET.InnerText
-            AugPET = petFile.SelectSingleNode("//AugPET")
-            TB_Aug_PET.Text = AugPET.InnerText
-            SepPET = petFile.SelectSingleNode("//SepPET")
-            TB_Sep_PET.Text = SepPET.InnerText
-            OctPET = petFile.SelectSingleNode("//OctPET")
-            TB_Oct_PET.Text = OctPET.InnerText
-            NovPET = petFile.SelectSingleNode("//NovPET")
-            TB_Nov_PET.Text = NovPET.InnerText
-            DecPET = petFile.SelectSingleNode("//DecPET")
-            TB_Dec_PET.Text = DecPET.InnerText
+                ' The months are read and written one at a time in calendar order. If one element is
+                ' absent, SelectSingleNode returns Nothing for it and the read stops there, leaving
+                ' the earlier months already replaced and the later ones untouched, as the first Catch
+                ' tells the user. So the file must hold all twelve elements.
+                Dim JanPET, FebPET, MarPET, AprPET, MayPET, JunPET, JulPET, AugPET, SepPET, OctPET, NovPET, DecPET As System.Xml.XmlNode
+                ' The "//" path matches an element of this name at any depth, and only the first match
+                ' in document order is used. Element names are case-sensitive, so "janpet" would not
+                ' match. InnerText is copied with no numeric check, so any spaces or extra text in the
+                ' file reach the box unchanged.
+                JanPET = petFile.SelectSingleNode("//JanPET")
+                TB_Jan_PET.Text = JanPET.InnerText
+                FebPET = petFile.SelectSingleNode("//FebPET")
+                TB_Feb_PET.Text = FebPET.InnerText
+                MarPET = petFile.SelectSingleNode("//MarPET")
+                TB_Mar_PET.Text = MarPET.InnerText
+                AprPET = petFile.SelectSingleNode("//AprPET")
+                TB_Apr_PET.Text = AprPET.InnerText
+                MayPET = petFile.SelectSingleNode("//MayPET")
+                TB_May_PET.Text = MayPET.InnerText
+                JunPET = petFile.SelectSingleNode("//JunPET")
+                TB_Jun_PET.Text = JunPET.InnerText
+                JulPET = petFile.SelectSingleNode("//JulPET")
+                TB_Jul_PET.Text = JulPET.InnerText
+                AugPET = petFile.SelectSingleNode("//AugPET")
+                TB_Aug_PET.Text = AugPET.InnerText
+                SepPET = petFile.SelectSingleNode("//SepPET")
+                TB_Sep_PET.Text = SepPET.InnerText
+                OctPET = petFile.SelectSingleNode("//OctPET")
+                TB_Oct_PET.Text = OctPET.InnerText
+                NovPET = petFile.SelectSingleNode("//NovPET")
+                TB_Nov_PET.Text = NovPET.InnerText
+                DecPET = petFile.SelectSingleNode("//DecPET")
+                TB_Dec_PET.Text = DecPET.InnerText
+            Catch Ex As NullReferenceException
+                MessageBox.Show("A month is missing from " + petFilePath + ". The months before it were loaded and the rest were left as they were.")
+            Catch Ex As Exception
+                MessageBox.Show(petFilePath + " could not be loaded: " + Ex.Message)
+            End Try
 
         End If
     End Sub
@@ -433,6 +439,7 @@ Partial Public Class RainwaterHarvester
 
         Dim GraphForm As New Graph
         GraphForm.ShowDialog()
+        GraphForm.Dispose()
 
     End Sub
 #End Region

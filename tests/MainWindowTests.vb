@@ -122,8 +122,12 @@ Public Class MainWindowTests
             s.Form.SimulateBut.PerformClick()
             s.Simulate(Path.Combine(s.Folder, "missing.rai"))
             s.Simulate(s.WriteFile("four.rai", "1,2009,1,1", "2,2009,1,2", "3,2009,1,3", "4,2009,1,4"))
+            s.Form.CB_WaterBackup.Checked = True
+            s.Form.TB_BackupTrigger.Text = ""
+            s.Simulate(s.Form.TB_RainFileName.Text)
 
-            Assert.Equal({"Enter Roof Area", "Input File Does Not Exist", "Input data file is not formatted correctly"}, s.Messages)
+            Assert.Equal({"Enter Roof Area", "Input File Does Not Exist", "Input data file is not formatted correctly",
+                          "Enter % of Cistern Volume to Start Filling with Backup Water"}, s.Messages)
             Assert.Equal("", s.Form.TB_TotalUsed.Text)
         End Using
     End Sub
@@ -157,7 +161,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub InputFile_SavedThenOpened_BringsEveryFieldBack()
+    Public Sub InputFile_SavedThenOpened_BringsEveryFieldBack_AndBadFilesAreReported()
         Using s As New Session()
             Dim inputTabs() As TabPage = {s.Form.TabSystemDesign, s.Form.TabBasicUsage, s.Form.TabCustomUsage, s.Form.TabIrrigation}
             Dim boxes = inputTabs.SelectMany(Function(tab) tab.Controls.OfType(Of TextBox)()).ToList()
@@ -182,6 +186,23 @@ Public Class MainWindowTests
             Assert.Empty(s.Messages)
             Assert.Equal("Loaded File: " & file, s.Form.Label_LoadedXMLFile.Text)
             Assert.Equal(saved, boxes.Select(Function(box) box.Text).Concat(ticks.Select(Function(box) box.Checked.ToString())).Concat(picks.Select(Function(pick) pick.Text)))
+
+            Dim text As String = System.IO.File.ReadAllText(file)
+            Dim bad() As String = {s.WriteFile("bad.xml", "not xml"),
+                                   s.WriteFile("old.xml", text.Replace("<IrrDec>true</IrrDec>", "")),
+                                   s.WriteFile("yes.xml", text.Replace("<IrrDec>true</IrrDec>", "<IrrDec>yes</IrrDec>"))}
+            For Each badFile In bad
+                s.ChooseFile(badFile)
+                s.Form.OpenInputFileToolStripMenuItem.PerformClick()
+                If badFile Is bad(0) Then Assert.Equal("Loaded File: " & file, s.Form.Label_LoadedXMLFile.Text)
+            Next
+            s.ChooseFile("/sys/inputs.xml")
+            s.Form.SaveInputFileToolStripMenuItem.PerformClick()
+
+            Assert.StartsWith(bad(0) & " could not be loaded: ", s.Messages(0))
+            Assert.Equal("A value is missing from " & bad(1) & ". The values before it were loaded and the rest were left as they were.", s.Messages(1))
+            Assert.StartsWith("IrrDec in " & bad(2) & " is not True or False.", s.Messages(2))
+            Assert.StartsWith("The input file could not be saved: ", s.Messages(3))
         End Using
     End Sub
 
@@ -197,6 +218,15 @@ Public Class MainWindowTests
             Assert.Equal(months.Select(Function(m, i) $"{i + 1}.5"),
                          {f.TB_Jan_PET.Text, f.TB_Feb_PET.Text, f.TB_Mar_PET.Text, f.TB_Apr_PET.Text, f.TB_May_PET.Text, f.TB_Jun_PET.Text,
                           f.TB_Jul_PET.Text, f.TB_Aug_PET.Text, f.TB_Sep_PET.Text, f.TB_Oct_PET.Text, f.TB_Nov_PET.Text, f.TB_Dec_PET.Text})
+
+            Dim bad() As String = {s.WriteFile("bad.pet", "not xml"), s.WriteFile("short.pet", "<PET><JanPET>9</JanPET></PET>")}
+            For Each badFile In bad
+                s.ChooseFile(badFile)
+                s.Click(s.Form.TabIrrigation, s.Form.BUT_PETFilename)
+            Next
+            Assert.StartsWith(bad(0) & " could not be loaded: ", s.Messages(0))
+            Assert.Equal("A month is missing from " & bad(1) & ". The months before it were loaded and the rest were left as they were.", s.Messages(1))
+            Assert.Equal({"9", "2.5"}, {f.TB_Jan_PET.Text, f.TB_Feb_PET.Text})
         End Using
     End Sub
 
