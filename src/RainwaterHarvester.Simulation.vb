@@ -83,8 +83,8 @@ Partial Public Class RainwaterHarvester
         TB_NitrogenOut_Prev.Text = TB_NitrogenOut.Text
         TB_PaybackPeriod_Prev.Text = TB_PaybackPeriod.Text
 
-        ' NitrogenOutVisible and FirstFlushVolVisible still hold the previous run's state from
-        ' 1409-1422. The _Prev boxes therefore show or hide together with the values just copied
+        ' NitrogenOutVisible and FirstFlushVolVisible still hold the state set at the end of the
+        ' previous run. The _Prev boxes therefore show or hide together with the values just copied
         ' into them.
         If FirstFlushVolVisible = True Then
             TB_FirstFlushVol_Prev.Visible = True
@@ -414,7 +414,7 @@ Partial Public Class RainwaterHarvester
                 Dec_PET = Double.Parse(TB_Dec_PET.Text)
 
                 ' PAW_Depth is the soil store in the same inches as rainfall and PET, since it is
-                ' divided by 12 into feet at 815. For example, 0.15 × 12 = 1.8.
+                ' divided by 12 into feet for the irrigation volume. For example, 0.15 × 12 = 1.8.
                 PAW_Depth = Plant_Avail_Water * Root_Depth
                 ' Allowable_Depletion is a percent. With PAW_Depth 1.8, a value of 50 gives a
                 ' trigger of 0.9, so irrigation starts once more than half the store is used.
@@ -435,8 +435,8 @@ Partial Public Class RainwaterHarvester
                 Toilet_Flush_Vol = Double.Parse(TB_GallonsFlush.Text)
                 Sewer_Cost = Double.Parse(TB_SewerCost.Text)
 
-                ' The backup levels are read only when the option is on, and the checks at 538 and
-                ' 942 use them only then.
+                ' The backup levels are read only when the option is on, and the backup checks in the
+                ' daily and hourly loops use them only then.
                 If CB_WaterBackup.Checked Then
                     Backup_Trigger = Double.Parse(TB_BackupTrigger.Text)
                     Backup_Stop = Double.Parse(TB_BackupStop.Text)
@@ -455,8 +455,8 @@ Partial Public Class RainwaterHarvester
                 counter2 = -1
                 num_cols = -1
                 ' num_rows ends as the index of the last line, one less than the line count. For
-                ' example, a 3,653-line file gives 3652, and the ReDim at 455 then sizes rows 0
-                ' through 3652.
+                ' example, a 3,653-line file gives 3652, and the ReDim of InputDataArray then sizes
+                ' rows 0 through 3652.
                 num_rows = -1
                 sr = File.OpenText(InputFileName)
                 Inputs = New ArrayList
@@ -552,8 +552,9 @@ Partial Public Class RainwaterHarvester
 
                         'Convert the InputDataArray's Date Columns to Integers
                         For ArrayRow = 0 To num_rows - 1
-                            ' Columns 0-3 must be integers. Column 0 is the day count used at
-                            ' 1343, and columns 1-3 supply the year, month and day used at 1395.
+                            ' Columns 0-3 must be integers. Column 0 is the day count used for
+                            ' Simulation_Length, and columns 1-3 supply the year, month and day
+                            ' used in the graph labels.
                             For ArrayNum = 0 To 3
                                 InputDataArray(ArrayRow, ArrayNum) = Int32.Parse(InputDataArray(ArrayRow, ArrayNum))
                             Next
@@ -892,7 +893,7 @@ Partial Public Class RainwaterHarvester
                             ' use for the month, plus toilets, plus irrigation.
                             DayVolumeUsed = Daily_Usage + WeekDayUsage + DayToiletVolume + Irrigation_Volume
 
-                            ' Demand is added here, before the cap at 832. Tot_Water_Used is
+                            ' Demand is added here, before the cap below. Tot_Water_Used is
                             ' therefore what was asked for, and Total_Volume_Used is what the
                             ' cistern delivered. Usage_Replaced_Percent relies on this order.
                             Tot_Water_Used = Tot_Water_Used + DayVolumeUsed
@@ -902,7 +903,7 @@ Partial Public Class RainwaterHarvester
                             If DayVolumeUsed > 0 Then Days_Used = Days_Used + 1
 
                             ' Use is capped at the start volume plus this step's capture, so the
-                            ' volume at 853 never drops below zero. Each capped step counts as a
+                            ' updated volume never drops below zero. Each capped step counts as a
                             ' shortfall.
                             If DayVolumeUsed > (Current_Cistern_Vol + DayVolumeCaptured) Then
                                 DayVolumeUsed = Current_Cistern_Vol + DayVolumeCaptured
@@ -972,8 +973,8 @@ Partial Public Class RainwaterHarvester
                         Day_Last_Rain = 0
                         Transpiration_Used = False
                         ' These lines give each hour its share of the daily values. They are
-                        ' shared fields, but 415-416 reparse them from the text boxes at the start
-                        ' of every run, so the division does not build up across runs.
+                        ' shared fields, but they are parsed again from the text boxes at the
+                        ' start of every run, so the division does not build up across runs.
                         Toilet_People = Toilet_People / 24
                         Daily_Usage = Daily_Usage / 24
 
@@ -1003,14 +1004,14 @@ Partial Public Class RainwaterHarvester
                         If PM9_Usage = True Then Hours_Used = Hours_Used + 1
                         If PM10_Usage = True Then Hours_Used = Hours_Used + 1
                         If PM11_Usage = True Then Hours_Used = Hours_Used + 1
-                        ' When no hour is ticked, every hour zeroes WeekDayUsage at 1238. The
-                        ' value 24 then only keeps the divisor at 1291 nonzero.
+                        ' When no hour is ticked, the Select Case Hour below zeroes WeekDayUsage.
+                        ' The value 24 then only keeps the divisor of WeekDayUsage nonzero.
                         If Hours_Used = 0 Then Hours_Used = 24
 
                         For x = 1 To num_rows - 1
 
-                            ' Column 4 is the hour, 0-23. The Select at 1238 handles only those
-                            ' values.
+                            ' Column 4 is the hour, 0-23. The Select Case Hour below handles only
+                            ' those values.
                             Hour = InputDataArray(x, 4)
                             Current_Month = InputDataArray(x, 2)
 
@@ -1336,7 +1337,7 @@ Partial Public Class RainwaterHarvester
                             End If
 
                             ' As in the daily loop, weekend hours get no toilet volume while
-                            ' ChkWeekend is unchecked. Toilet_People was divided by 24 at 888, so
+                            ' ChkWeekend is unchecked. Toilet_People was divided by 24 above, so
                             ' 3 people × 5 × 1.6 gal gives 1 gal per hour and 24 gal per day.
                             If (Day_Of_Week = 1 Or Day_Of_Week = 7) And ChkWeekend.Checked = False Then
                                 DayToiletVolume = 0
@@ -1492,9 +1493,9 @@ Partial Public Class RainwaterHarvester
                     ' $140, less 2,000 backup gal × $0.007 = $14, gives $126.
                     Additional_Water_Cost = (Backup_Water_Used * (Water_Cost + Sewer_Cost))
                     Tot_Savings = (Total_Volume_Used * (Water_Cost + Sewer_Cost)) - Additional_Water_Cost
-                    ' These divisions by years come after 1356-1357, which need the run totals.
-                    ' Backup_Water_Used and Total_Volume_Used are themselves divided only at
-                    ' 1363-1364, after 1356-1361 have read them.
+                    ' These divisions by years come after the cost and savings lines, which need
+                    ' the run totals. Backup_Water_Used and Total_Volume_Used are themselves divided
+                    ' only further down, after the cost, savings and nitrogen lines have read them.
                     Additional_Water_Cost = Additional_Water_Cost / Simulation_Length
                     Tot_Savings = Tot_Savings / Simulation_Length
                     ' This gives payback in whole years of yearly savings, e.g. $1,500 / $150 =
@@ -1503,7 +1504,7 @@ Partial Public Class RainwaterHarvester
                     ' Gallons × 3.7854118 L/gal × Nitrogen_Conc (mg/L) / 453,592 mg/lb gives
                     ' pounds, which are then spread per year. For example, 50,000 gal × 3.7854118
                     ' × 2 / 453,592 ≈ 0.83 lb. The line reads run totals, so it must stay before
-                    ' 1363-1364.
+                    ' Total_Volume_Used and Backup_Water_Used are divided by the years.
                     Tot_Nitrogen_Out = ((Total_Volume_Used - Backup_Water_Used) * 3.7854118 * Nitrogen_Conc) / 453592 / Simulation_Length
                     ' This keeps two decimals, so 0.8347 becomes 0.83.
                     Tot_Nitrogen_Out = System.Math.Round(Tot_Nitrogen_Out * 100) / 100
@@ -1561,7 +1562,7 @@ Partial Public Class RainwaterHarvester
 
                     ' Nitrogen and first-flush results are hidden whenever backup water was used,
                     ' and first flush is also hidden for hourly runs. The next run reads these
-                    ' flags at 84-93 so that the _Prev boxes match what they hold.
+                    ' flags at its start so that the _Prev boxes match what they hold.
                     If Backup_Water_Used > 0 Then
                         TB_NitrogenOut.Visible = False
                         TB_FirstFlushVol.Visible = False
