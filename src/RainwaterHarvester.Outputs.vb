@@ -33,12 +33,12 @@ Partial Public Class RainwaterHarvester
 
     Private Sub SystemTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SystemTimer.Tick
 
-        ' Rows advance by at most 4 per tick, so stopping at num_rows - 4 keeps ak +
-        ' Animation_Step inside the data rows. The timer keeps ticking without drawing until Stop
-        ' or Reset is pressed.
-        If ak < num_rows - 4 Then
+        ' Rows advance by at most 4 per tick, so stopping at num_rows - 4 keeps Animation_Row
+        ' + Animation_Step inside the data rows. The timer keeps ticking without drawing until
+        ' Stop or Reset is pressed.
+        If Animation_Row < num_rows - 4 Then
             'Code to animate the cistern visually
-            ak = ak + Animation_Step
+            Animation_Row = Animation_Row + Animation_Step
             ' Drawing on CreateGraphics is not kept by the control, so each tick clears and
             ' redraws the whole bar.
             Dim g1 As Graphics = CisternGraph.CreateGraphics()
@@ -49,13 +49,13 @@ Partial Public Class RainwaterHarvester
             Dim p1 As New Point(40, 100)
             ' Column 3 is used as a 0 to 1 fill fraction scaled to 100 pixels, drawn upward from y
             ' = 100. For example, 0.25 gives a bar from y = 100 to y = 75.
-            Dim p2 As New Point(40, 100 - 100 * OutputDataArray(ak, 3))
+            Dim p2 As New Point(40, 100 - 100 * OutputDataArray(Animation_Row, 3))
             g1.DrawLine(a1, p1, p2)
             a1.Dispose()
             g1.Dispose()
             ' The date is built from columns 2, 3 and 1 in that order, the same as the date column
             ' in the saved file.
-            Lbl_AnimDate.Text = InputDataArray(ak, 2).ToString + "/" + InputDataArray(ak, 3).ToString + "/" + InputDataArray(ak, 1).ToString
+            Lbl_AnimDate.Text = InputDataArray(Animation_Row, 2).ToString + "/" + InputDataArray(Animation_Row, 3).ToString + "/" + InputDataArray(Animation_Row, 1).ToString
         Else
             Exit Sub
         End If
@@ -69,9 +69,9 @@ Partial Public Class RainwaterHarvester
         SystemTimer.Stop()
 
         ' Data rows start at 1, matching the export loops, so reset returns to the first data row.
-        ak = 1
+        Animation_Row = 1
 
-        Lbl_AnimDate.Text = InputDataArray(ak, 2).ToString + "/" + InputDataArray(ak, 3).ToString + "/" + InputDataArray(ak, 1).ToString
+        Lbl_AnimDate.Text = InputDataArray(Animation_Row, 2).ToString + "/" + InputDataArray(Animation_Row, 3).ToString + "/" + InputDataArray(Animation_Row, 1).ToString
 
     End Sub
 

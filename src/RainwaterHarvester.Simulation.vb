@@ -63,7 +63,7 @@ Partial Public Class RainwaterHarvester
         Dim inputValue As Object
         Dim ArrayRow As Integer
         Dim ArrayNum As Integer
-        Dim Transpiration_Used As Boolean
+        Dim First_Flush_Counted As Boolean
         Dim Day_Last_Rain As Integer
 
         ProgressBar.Value = 1
@@ -971,7 +971,7 @@ Partial Public Class RainwaterHarvester
                         ReDim OutputDataArray(num_rows, 4)
 
                         Day_Last_Rain = 0
-                        Transpiration_Used = False
+                        First_Flush_Counted = False
                         ' These lines give each hour its share of the daily values. They are
                         ' shared fields, but they are parsed again from the text boxes at the
                         ' start of every run, so the division does not build up across runs.
@@ -1024,7 +1024,7 @@ Partial Public Class RainwaterHarvester
                             'Current Hour is Midnight do the following
                             If Hour = 0 Then
                                 Daily_First_Flush = 0
-                                Transpiration_Used = False
+                                First_Flush_Counted = False
                                 If Day_Of_Week = 7 Then
                                     Day_Of_Week = 1
                                 Else
@@ -1439,10 +1439,10 @@ Partial Public Class RainwaterHarvester
                             End If
 
                             If Daily_First_Flush > First_Flush_Depth Then
-                                ' Transpiration_Used marks that the hour in which the day's rain
+                                ' First_Flush_Counted marks that the hour in which the day's rain
                                 ' crossed First_Flush_Depth has been counted. It is set true here
                                 ' and resets only at hour 0, so later hours that day add nothing.
-                                If Transpiration_Used = False Then
+                                If First_Flush_Counted = False Then
                                     ' First_Flush_Depth − (rain before this hour) is the part of
                                     ' this hour's rain still needed to reach the depth. For
                                     ' example, a 0.1 in depth with 0.06 in earlier gives 0.04 in.
@@ -1453,7 +1453,7 @@ Partial Public Class RainwaterHarvester
                                         Tot_Event_Flush_First = Tot_Event_Flush_First + (((Capture_Ratio * (First_Flush_Depth - (Daily_First_Flush - InputDataArray(x, 5))) / 12) * Roof_Area * 7.4805))
                                     End If
                                 End If
-                                Transpiration_Used = True
+                                First_Flush_Counted = True
                             End If
 
                             'Update the Current Cistern Volume

@@ -20,7 +20,7 @@ Partial Public Class RainwaterHarvester 'Very important that this key word is 'p
     Public Toilet_Flush_Vol As Double = 1.6
 
 
-    Public ak As Integer = 1        'this is a counter used to create an array of data in the precipitation data
+    Public Animation_Row As Integer = 1        'the data row the animation has reached
     Public bk As Integer = 1        'array used to write the output to a file
 
     Public Hour As Integer = 0
