@@ -17,8 +17,7 @@ Partial Public Class RainwaterHarvester
         TB_BackupTrigger.Text = Backup_Trigger.ToString
         TB_BackupStop.Text = Backup_Stop.ToString
 
-        ' Relies on Option Strict Off to turn the integer 50 into the text "50".
-        TB_AllowableDepletion.Text = 50
+        TB_AllowableDepletion.Text = Allowable_Depletion.ToString
 
         'Default irrigation months
         CB_Irr_Mar.Checked = True
